@@ -26,6 +26,16 @@ Namespace ASP
         End Sub
 
         ''' <summary>
+        ''' The page is marked AutoEventWireup="false": its handlers are joined by Handles clauses
+        ''' alone, so Page_Load is not wired a second time by its name.
+        ''' </summary>
+        Protected Overrides ReadOnly Property SupportAutoEvents() As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+
+        ''' <summary>
         ''' The hook that Visual Studio's Page Inspector reads to map each control back to its markup.
         ''' Nothing here reads it. The builders call it both with one array and with its five values.
         ''' </summary>
