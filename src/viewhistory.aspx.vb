@@ -17,6 +17,8 @@ Partial Class passwords_Shared_viewhistory
             If Session("ImpersonatingUser") = "True" Then Response.Redirect("/error/insufficientpermissions2.aspx")
 
 
+            QueryPasswordListOptions() ' To get the password list options
+
             If Session("NavigatedFromAdministration") = "True" Then
                 ' Don't do any further logic than this as we just want the user to view the screen
             Else
@@ -48,13 +50,12 @@ Partial Class passwords_Shared_viewhistory
                 If Session("EnableCompareScreen").ToString = "0" Then
                     Response.Redirect("/error/insufficientpermissions6.aspx")
                 End If
+
+                QueryIfUserHasPermissions() ' If the user has access to this screen, but has never viewed this password before, they wont have an entry in the PasswordObject table
+                ' This function determines if they have ever been granted access directly or via a Security Group
             End If
 
 
-            QueryIfUserHasPermissions() ' If the user has access to this screen, but has never viewed this password before, they wont have an entry in the PasswordObject table
-            ' This function determines if they have ever been granted access directly or via a Security Group
-
-            QueryPasswordListOptions() ' To get the password list options
             Passwordstate.Password.PasswordCheckOutRequired(Session("PasswordID")) ' Check to see if this password requires Check Out
 
             If Session("ProvideAccessReason") = "True" And Not Request.QueryString.Item("ReasonProvided") = "True" Then
@@ -324,7 +325,7 @@ Partial Class passwords_Shared_viewhistory
                                 GenericField10_1.InnerHtml = CType(row("GenericField10"), Date).ToString("d", culture)
                             End If
                         Else
-                            GenericField10_1.InnerHtml = HttpUtility.HtmlEncode(row("GenericField10").ToString)
+                            GenericField10_1.InnerHtml = Common.DBTextToHTML(row("GenericField10").ToString)
                         End If
                     Else
                         GenericField10_1.InnerHtml = "&nbsp;"
@@ -366,7 +367,7 @@ Partial Class passwords_Shared_viewhistory
                     End If
 
                     If row("Notes").ToString <> "" Then
-                        Notes1.InnerHtml = HttpUtility.HtmlEncode(row("Notes").ToString)
+                        Notes1.InnerHtml = Common.DBTextToHTML(row("Notes").ToString)
                     Else
                         Notes1.InnerHtml = "&nbsp;"
                     End If
@@ -590,7 +591,7 @@ Partial Class passwords_Shared_viewhistory
                         End If
 
                         If row("Notes").ToString <> "" Then
-                            Notes1.InnerHtml = HttpUtility.HtmlEncode(row("Notes").ToString)
+                            Notes1.InnerHtml = Common.DBTextToHTML(row("Notes").ToString)
                         Else
                             Notes1.InnerHtml = "&nbsp;"
                         End If
@@ -798,7 +799,7 @@ Partial Class passwords_Shared_viewhistory
                         End If
 
                         If row("Notes").ToString <> "" Then
-                            Notes2.InnerHtml = HttpUtility.HtmlEncode(row("Notes").ToString)
+                            Notes2.InnerHtml = Common.DBTextToHTML(row("Notes").ToString)
                         Else
                             Notes2.InnerHtml = "&nbsp;"
                         End If

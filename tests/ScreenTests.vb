@@ -16,9 +16,9 @@ Public Class OpenAndNavigateTests
     Private Sub ThreeVersions(ByVal id As Integer)
         site.AddPassword(id, "M")
         Execute(site.Database, "INSERT INTO PasswordListColumnSettings (PasswordListID, GenericField1_Settings) VALUES (@p0, 'True;;Server;1')", id)
-        site.AddHistory(id, New DateTime(2026, 1, 5, 9, 0, 0), "jsmith", "Web01", genericField1:="alpha")
-        site.AddHistory(id, New DateTime(2026, 2, 10, 10, 30, 0), "jsmith", "Web01", genericField1:="beta")
-        site.AddHistory(id, New DateTime(2026, 3, 15, 14, 45, 0), "akane", "Web01 admin", genericField1:="gamma")
+        site.AddHistory(id, New DateTime(2026, 1, 5, 9, 0, 0), "jsmith", "Web01", "GenericField1=alpha")
+        site.AddHistory(id, New DateTime(2026, 2, 10, 10, 30, 0), "jsmith", "Web01", "GenericField1=beta")
+        site.AddHistory(id, New DateTime(2026, 3, 15, 14, 45, 0), "akane", "Web01 admin", "GenericField1=gamma")
     End Sub
 
     <Fact>

@@ -26,13 +26,13 @@ Public Class SiteFixture
 
         Using client As New HttpClient()
             For attempt As Integer = 1 To 240
+                ' Until the page itself answers: nginx answers 502 while the FastCGI server is starting.
                 Try
-                    client.GetAsync("http://127.0.0.1:" & Port & "/passwords/shared/viewhistory.aspx").Result.Dispose()
-                    Exit For
+                    If client.GetAsync("http://127.0.0.1:" & Port & "/passwords/shared/viewhistory.aspx").Result.StatusCode <> HttpStatusCode.BadGateway Then Exit For
                 Catch ex As AggregateException
-                    If server.HasExited Then Throw New InvalidOperationException("The start command ended with " & server.ExitCode)
-                    Threading.Thread.Sleep(500)
                 End Try
+                If server.HasExited Then Throw New InvalidOperationException("The start command ended with " & server.ExitCode)
+                Threading.Thread.Sleep(500)
             Next
         End Using
         Execute(Database, "INSERT INTO Users (UserID, FirstName, Surname, EmailAddress) VALUES (@p0, @p1, @p2, @p3), (@p4, @p5, @p6, @p7)",
@@ -47,19 +47,27 @@ Public Class SiteFixture
         Return free
     End Function
 
-    ''' <summary>A list (with jsmith's permission on it, if any), and a password in it.</summary>
-    Public Sub AddPassword(ByVal id As Integer, ByVal permission As String, Optional ByVal listOptions As String = "")
-        Execute(Database, "INSERT INTO PasswordLists (PasswordListID, PasswordList" & If(listOptions = "", "", ", " & listOptions.Split("="c)(0)) &
-                ") VALUES (@p0, @p1" & If(listOptions = "", "", ", " & listOptions.Split("="c)(1)) & ")", id, "List " & id)
+    ''' <summary>
+    ''' A list with jsmith's permission on it (none when permission is ""), each "Column=Value" of
+    ''' options setting one of its options, and in it the password with the same ID.
+    ''' </summary>
+    Public Sub AddPassword(ByVal id As Integer, ByVal permission As String, ByVal ParamArray options As String())
+        Dim values As New Dictionary(Of String, Object) From {{"PasswordListID", id}, {"PasswordList", "List " & id}}
+        SetFields(values, options)
+        Insert(Database, "PasswordLists", values)
         If permission <> "" Then Execute(Database, "INSERT INTO PasswordListACL (PasswordListID, UserID, Permissions) VALUES (@p0, 'jsmith', @p1)", id, permission)
         Execute(Database, "INSERT INTO Passwords (PasswordID, PasswordListID, Title, UserName, Description) VALUES (@p0, @p0, @p1, 'administrator', 'Web server')", id, "Password " & id)
     End Sub
 
-    ''' <summary>A saved version of the password, changed on the day given by who.</summary>
-    Public Sub AddHistory(ByVal passwordID As Integer, ByVal changed As DateTime, ByVal who As String, ByVal title As String,
-                          Optional ByVal password As String = "secret", Optional ByVal genericField1 As String = Nothing, Optional ByVal notes As String = Nothing)
-        Execute(Database, "INSERT INTO PasswordsHistory (PasswordID, DateChanged, UserID, Title, UserName, Password, GenericField1, Notes) " &
-                "VALUES (@p0, @p1, @p2, @p3, 'administrator', @p4, @p5, @p6)", passwordID, changed, who, title, password, genericField1, notes)
+    ''' <summary>
+    ''' A saved version of the password, changed at that time by who, with the user name
+    ''' "administrator" and the password "secret" unless a "Column=Value" of fields says otherwise.
+    ''' </summary>
+    Public Sub AddHistory(ByVal passwordID As Integer, ByVal changed As Object, ByVal who As String, ByVal title As String, ByVal ParamArray fields As String())
+        Dim values As New Dictionary(Of String, Object) From {{"PasswordID", passwordID}, {"DateChanged", changed}, {"UserID", who}, {"Title", title},
+                                                                {"UserName", "administrator"}, {"Password", "secret"}}
+        SetFields(values, fields)
+        Insert(Database, "PasswordsHistory", values)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -39,6 +39,19 @@ Public Module TestDatabase
         End Using
     End Sub
 
+    ''' <summary>Sets each "Column=Value" of fields in values.</summary>
+    Public Sub SetFields(ByVal values As Dictionary(Of String, Object), ByVal fields As String())
+        For Each field As String In fields
+            values(field.Substring(0, field.IndexOf("="c))) = field.Substring(field.IndexOf("="c) + 1)
+        Next
+    End Sub
+
+    ''' <summary>Inserts one row of values, column by column, as parameters.</summary>
+    Public Sub Insert(ByVal file As String, ByVal table As String, ByVal values As Dictionary(Of String, Object))
+        Execute(file, "INSERT INTO " & table & " (" & String.Join(", ", values.Keys) & ") VALUES (" &
+                String.Join(", ", values.Keys.Select(Function(key, i) "@p" & i)) & ")", values.Values.ToArray())
+    End Sub
+
     Public Function Scalar(ByVal file As String, ByVal sql As String) As Object
         Using connection As DbConnection = Open(file), command As DbCommand = connection.CreateCommand()
             command.CommandText = sql
