@@ -31,7 +31,7 @@ Public Class ExampleCaller
         context.Response.ContentType = "text/html"
         context.Response.Write(
             "<!DOCTYPE html>" & vbCrLf &
-            "<html><head><title>Example caller</title></head><body>" & vbCrLf &
+            "<html><head><title>Example caller</title><link rel=""icon"" href=""data:,"" /></head><body>" & vbCrLf &
             "<iframe name=""shell_frame"" style=""display: none;"" srcdoc=""<script>function refreshPasswordsGrid(arg) { top.document.getElementById('status').textContent = 'Passwords grid refreshed'; }</script>""></iframe>" & vbCrLf &
             "<p id=""status""></p>" & vbCrLf &
             "<iframe id=""radWindow"" src=""/passwords/shared/viewhistory.aspx?NavFrom=PasswordsPage"" style=""position: absolute; border: 1px solid #999; width: 600px; height: 400px;""></iframe>" & vbCrLf &

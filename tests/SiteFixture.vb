@@ -39,7 +39,7 @@ Public Class SiteFixture
                 "jsmith", "John", "Smith", "jsmith@localhost", "akane", "Anna", "Kane", "akane@localhost")
     End Sub
 
-    Private Shared Function FreePort() As Integer
+    Public Shared Function FreePort() As Integer
         Dim listener As New TcpListener(IPAddress.Loopback, 0)
         listener.Start()
         Dim free As Integer = CType(listener.LocalEndpoint, IPEndPoint).Port
