@@ -14,8 +14,7 @@ Namespace Passwordstate
         ' one of the user's security groups.
         Friend Const GrantReachesUser As String = "(acl.UserID = @p1 OR acl.SecurityGroupID IN (SELECT SecurityGroupID FROM SecurityGroupMembership WHERE UserID = @p1))"
 
-        Private Shared Function Command(ByVal factory As DbProviderFactory, ByVal sql As String, ByVal parameters As Object()) As DbCommand
-            Dim settings As ConnectionStringSettings = ConfigurationManager.ConnectionStrings("Database")
+        Private Shared Function Command(ByVal factory As DbProviderFactory, ByVal settings As ConnectionStringSettings, ByVal sql As String, ByVal parameters As Object()) As DbCommand
             Dim connection As DbConnection = factory.CreateConnection()
             connection.ConnectionString = settings.ConnectionString
             Dim dbCommand As DbCommand = connection.CreateCommand()
@@ -29,23 +28,21 @@ Namespace Passwordstate
             Return dbCommand
         End Function
 
-        Private Shared Function Factory() As DbProviderFactory
-            Return DbProviderFactories.GetFactory(ConfigurationManager.ConnectionStrings("Database").ProviderName)
-        End Function
-
         Friend Shared Function Query(ByVal sql As String, ByVal ParamArray parameters As Object()) As DataTable
-            Dim providerFactory As DbProviderFactory = Factory()
+            Dim settings As ConnectionStringSettings = ConfigurationManager.ConnectionStrings("Database")
+            Dim factory As DbProviderFactory = DbProviderFactories.GetFactory(settings.ProviderName)
             Dim table As New DataTable()
-            Using dbCommand As DbCommand = Command(providerFactory, sql, parameters), adapter As DbDataAdapter = providerFactory.CreateDataAdapter()
+            Using dbCommand As DbCommand = Command(factory, settings, sql, parameters), connection As DbConnection = dbCommand.Connection,
+                  adapter As DbDataAdapter = factory.CreateDataAdapter()
                 adapter.SelectCommand = dbCommand
                 adapter.Fill(table)
-                dbCommand.Connection.Dispose()
             End Using
             Return table
         End Function
 
         Friend Shared Sub Execute(ByVal sql As String, ByVal ParamArray parameters As Object())
-            Using dbCommand As DbCommand = Command(Factory(), sql, parameters), connection As DbConnection = dbCommand.Connection
+            Dim settings As ConnectionStringSettings = ConfigurationManager.ConnectionStrings("Database")
+            Using dbCommand As DbCommand = Command(DbProviderFactories.GetFactory(settings.ProviderName), settings, sql, parameters), connection As DbConnection = dbCommand.Connection
                 connection.Open()
                 dbCommand.ExecuteNonQuery()
             End Using
