@@ -51,7 +51,8 @@ Public Class BrowserTests
                     session = "/session/" & CType(WebDriver(HttpMethod.Post, "/session", New With {.capabilities = New With {.alwaysMatch = New Dictionary(Of String, Object) From {
                         {"goog:loggingPrefs", New With {.browser = "ALL"}},
                         {"goog:chromeOptions", New With {.binary = "/usr/bin/chromium", .args = {"--headless", "--no-sandbox", "--disable-gpu", "--disable-quic", "--no-first-run",
-                            "--disable-background-networking", "--disable-component-update", "--disable-sync", "--window-size=1200,900"}}}}}}), Dictionary(Of String, Object))("sessionId")
+                            "--disable-background-networking", "--disable-component-update", "--disable-sync", "--window-size=1200,900",
+                            "--user-data-dir=" & IO.Path.Combine(IO.Path.GetTempPath(), "viewhistory-chromium-" & Guid.NewGuid().ToString("N"))}}}}}}), Dictionary(Of String, Object))("sessionId")
                     Exit For
                 Catch ex As AggregateException
                     Threading.Thread.Sleep(100)
