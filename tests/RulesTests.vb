@@ -4,13 +4,10 @@ Imports System.Net
 ''' <summary>The screen's rules, through the served site, entered through the example caller.</summary>
 <Collection("Site")>
 Public Class RulesTests
-
-    Private ReadOnly site As SiteFixture
-    Private ReadOnly browser As Browser
+    Inherits SiteTests
 
     Public Sub New(ByVal site As SiteFixture)
-        Me.site = site
-        browser = New Browser(site)
+        MyBase.New(site)
     End Sub
 
     Private Sub TwoVersions(ByVal id As Integer, ByVal ParamArray fields As String())

@@ -82,6 +82,19 @@ Public Class SiteCollection
     Implements ICollectionFixture(Of SiteFixture)
 End Class
 
+''' <summary>Tests through the served site, each with a browser session of its own.</summary>
+Public MustInherit Class SiteTests
+
+    Protected ReadOnly site As SiteFixture
+    Protected ReadOnly browser As Browser
+
+    Protected Sub New(ByVal site As SiteFixture)
+        Me.site = site
+        browser = New Browser(site)
+    End Sub
+
+End Class
+
 ''' <summary>
 ''' A browser session: signs in through the example caller with the settings of the full
 ''' application, opens the screen and posts back its buttons with the page's own hidden fields.
