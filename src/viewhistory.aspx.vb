@@ -367,7 +367,7 @@ Partial Class passwords_Shared_viewhistory
                     End If
 
                     If row("Notes").ToString <> "" Then
-                        Notes1.InnerHtml = Common.DBTextToHTML(row("Notes").ToString)
+                        Notes1.InnerHtml = HttpUtility.HtmlEncode(row("Notes").ToString)
                     Else
                         Notes1.InnerHtml = "&nbsp;"
                     End If
@@ -591,7 +591,7 @@ Partial Class passwords_Shared_viewhistory
                         End If
 
                         If row("Notes").ToString <> "" Then
-                            Notes1.InnerHtml = Common.DBTextToHTML(row("Notes").ToString)
+                            Notes1.InnerHtml = HttpUtility.HtmlEncode(row("Notes").ToString)
                         Else
                             Notes1.InnerHtml = "&nbsp;"
                         End If
@@ -799,7 +799,7 @@ Partial Class passwords_Shared_viewhistory
                         End If
 
                         If row("Notes").ToString <> "" Then
-                            Notes2.InnerHtml = Common.DBTextToHTML(row("Notes").ToString)
+                            Notes2.InnerHtml = HttpUtility.HtmlEncode(row("Notes").ToString)
                         Else
                             Notes2.InnerHtml = "&nbsp;"
                         End If

@@ -39,8 +39,9 @@ Public Class BrowserTests
     <Fact>
     Public Sub TheScreenFitsItsWindowWithRowsOfEvenHeightAndCloseClosesIt()
         site.AddPassword(801, "M")
-        site.AddHistory(801, New DateTime(2026, 5, 1), "jsmith", "Web01", "Notes=one line")
-        site.AddHistory(801, New DateTime(2026, 6, 1), "jsmith", "Web01", "Notes=first" & vbLf & "second" & vbLf & "third")
+        Execute(site.Database, "INSERT INTO PasswordListColumnSettings (PasswordListID, GenericField1_Settings) VALUES (801, @p0)", "True;;;1")
+        site.AddHistory(801, New DateTime(2026, 5, 1), "jsmith", "Web01", "GenericField1=one line")
+        site.AddHistory(801, New DateTime(2026, 6, 1), "jsmith", "Web01", "GenericField1=first" & vbLf & "second" & vbLf & "third")
         Dim port As Integer = SiteFixture.FreePort()
         Dim driver As Process = Process.Start(New ProcessStartInfo("chromedriver", "--port=" & port) With {.UseShellExecute = False, .RedirectStandardOutput = True})
         client.BaseAddress = New Uri("http://127.0.0.1:" & port)
@@ -65,7 +66,7 @@ Public Class BrowserTests
             Assert.True(WaitFor(session, "return document.getElementById('radWindow').style.width === '880px';"), "ResizeWindow sized the window")
             Dim frame As Object = WebDriver(HttpMethod.Post, session & "/element", New With {.using = "css selector", .value = "#radWindow"})
             WebDriver(HttpMethod.Post, session & "/frame", New With {.id = frame})
-            Assert.True(CBool(Run(session, "return $('#Notes1').height() === $('#Notes2').height() && $('#Notes1').height() > $('#Title1').height();")))
+            Assert.True(CBool(Run(session, "return $('#GenericField1_1').height() === $('#GenericField1_2').height() && $('#GenericField1_1').height() > $('#Title1').height();")))
             Assert.Equal("", Run(session, "return $('[id$=Div] td div[id]').filter(function () { return this.id.slice(-1) === '1' && $(this).height() !== $('#' + this.id.slice(0, -1) + '2').height(); }).map(function () { return this.id; }).get().join(' ');"))
 
             Dim close As Dictionary(Of String, Object) = CType(WebDriver(HttpMethod.Post, session & "/element", New With {.using = "css selector", .value = "#CloseButton"}), Dictionary(Of String, Object))

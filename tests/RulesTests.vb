@@ -27,10 +27,10 @@ Public Class RulesTests
     <Fact>
     Public Sub TheListsColumnSettingsChooseTheRowsTheirLabelsAndTypes()
         site.AddPassword(201, "M")
-        Execute(site.Database, "INSERT INTO PasswordListColumnSettings (PasswordListID, UserName_Settings, GenericField2_Settings) VALUES (201, @p0, @p1)",
-                "False;;;1", "True;;Server;6")
+        Execute(site.Database, "INSERT INTO PasswordListColumnSettings (PasswordListID, UserName_Settings, GenericField1_Settings, GenericField2_Settings) VALUES (201, @p0, @p1, @p2)",
+                "False;;;1", "True;;;1", "True;;Server;6")
         site.AddHistory(201, New DateTime(2026, 5, 1, 8, 0, 0), "jsmith", "Web01", "GenericField2=2026-05-01")
-        site.AddHistory(201, New DateTime(2026, 6, 2, 17, 5, 9), "jsmith", "Web01", "GenericField2=2026-06-02", "Notes=line one" & vbLf & "line <two>")
+        site.AddHistory(201, New DateTime(2026, 6, 2, 17, 5, 9), "jsmith", "Web01", "GenericField2=2026-06-02", "GenericField1=line one" & vbLf & "line <two>", "Notes=note one" & vbLf & "note <two>")
         browser.SignIn(201, "UserCultureInfo=de-DE")
         browser.Open()
 
@@ -39,7 +39,9 @@ Public Class RulesTests
         Assert.Equal("02.06.2026", browser.Inner("GenericField2_1"))
         Assert.Equal("01.05.2026", browser.Inner("GenericField2_2"))
         Assert.Equal("02.06.2026 17:05:09", browser.Inner("DateChanged1"))
-        Assert.Equal("line one<br />line &lt;two&gt;", browser.Inner("Notes1"))
+        Assert.Equal("Generic Field 1", browser.Inner("GenericField1Label"))
+        Assert.Equal("line one<br />line &lt;two&gt;", browser.Inner("GenericField1_1"))
+        Assert.Contains(">note one" & vbLf & "note &lt;two&gt;</", browser.Html)
     End Sub
 
     <Fact>
