@@ -112,15 +112,13 @@ Public Class Browser
 
     ''' <summary>Signs jsmith in with the password given selected; each "Key=Value" changes a setting.</summary>
     Public Sub SignIn(ByVal passwordID As Integer, ByVal ParamArray settings As String())
-        Dim values As New Dictionary(Of String, String) From {
+        Dim values As New Dictionary(Of String, Object) From {
             {"UserID", "jsmith"}, {"FirstName", "John"}, {"Surname", "Smith"}, {"CultureInfo", "en-US"}, {"UserCultureInfo", ""},
             {"PasswordListID", passwordID.ToString()}, {"PasswordID", passwordID.ToString()}, {"EnableCompareScreen", "16"},
             {"CompareScreenPasswordVisibility", "1"}, {"PasswordMaskingLength", "0"}, {"GuestCanCreatePasswords", "False"},
             {"ImpersonatingUser", "False"}, {"NavigatedFromAdministration", "False"}, {"AccessReason", ""}, {"PasswordFolderID", "1"}}
-        For Each setting As String In settings
-            values(setting.Split("="c)(0)) = setting.Split("="c)(1)
-        Next
-        Request(HttpMethod.Get, "/example/open.ashx?" & String.Join("&", values.Select(Function(v) v.Key & "=" & Uri.EscapeDataString(v.Value))))
+        SetFields(values, settings)
+        Request(HttpMethod.Get, "/example/open.ashx?" & String.Join("&", values.Select(Function(v) v.Key & "=" & Uri.EscapeDataString(v.Value.ToString()))))
     End Sub
 
     Public Sub Open(Optional ByVal query As String = "NavFrom=PasswordsPage")
