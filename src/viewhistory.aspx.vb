@@ -70,7 +70,7 @@ Partial Class passwords_Shared_viewhistory
             If Session("CompareScreenPasswordVisibility") = "3" Then
                 PasswordDiv.Visible = False
             Else
-                If Session("CompareScreenPasswordVisibility") = "2" Then
+                If Session("CompareScreenPasswordVisibility") = "2" And Session("HidePasswords") <> True Then
                     UnmaskButton.Visible = True
                 End If
 
@@ -347,7 +347,7 @@ Partial Class passwords_Shared_viewhistory
 
                     If row("Password").ToString <> "" Then
 
-                        If Session("CompareScreenPasswordVisibility") = "2" Then ' Masked, but if user clicks, it shows
+                        If Session("CompareScreenPasswordVisibility") = "2" And Session("HidePasswords") <> True Then ' Masked, but if user clicks, it shows
                             Password1HID.InnerHtml = HttpUtility.HtmlEncode(row("Password").ToString) ' This is a hidden variable storing the Password value
                             Password1.InnerHtml = HttpUtility.HtmlEncode(MaskPassword(row("Password").ToString))
                         ElseIf Session("HidePasswords") = True Then
@@ -357,12 +357,15 @@ Partial Class passwords_Shared_viewhistory
                         End If
                     Else
                         Password1.InnerHtml = "&nbsp;"
+                        Password1HID.InnerHtml = Password1.InnerHtml
                     End If
                     If Session("RequiresCheckout") = True Then
                         If Session("CheckOutUserID") <> "" And Session("CheckOutUserID") <> Session("UserID") Then
                             Password1.InnerHtml = "Checkout Option Prevents Viewing Password Values"
+                            Password1HID.InnerHtml = Password1.InnerHtml
                         ElseIf Session("CheckOutUserID") = "" Then
                             Password1.InnerHtml = "Checkout Option Prevents Viewing Password Values"
+                            Password1HID.InnerHtml = Password1.InnerHtml
                         End If
                     End If
 
@@ -571,7 +574,7 @@ Partial Class passwords_Shared_viewhistory
                         End If
 
                         If row("Password").ToString <> "" Then
-                            If Session("CompareScreenPasswordVisibility") = "2" Then ' Masked, but if user clicks, it shows
+                            If Session("CompareScreenPasswordVisibility") = "2" And Session("HidePasswords") <> True Then ' Masked, but if user clicks, it shows
                                 Password1HID.InnerHtml = HttpUtility.HtmlEncode(row("Password").ToString) ' This is a hidden variable storing the Password value
                                 Password1.InnerHtml = HttpUtility.HtmlEncode(MaskPassword(row("Password").ToString))
                             ElseIf Session("HidePasswords") = True Then
@@ -581,12 +584,15 @@ Partial Class passwords_Shared_viewhistory
                             End If
                         Else
                             Password1.InnerHtml = "&nbsp;"
+                            Password1HID.InnerHtml = Password1.InnerHtml
                         End If
                         If Session("RequiresCheckout") = True Then
                             If Session("CheckOutUserID") <> "" And Session("CheckOutUserID") <> Session("UserID") Then
                                 Password1.InnerHtml = "Checkout Option Prevents Viewing Password Values"
+                                Password1HID.InnerHtml = Password1.InnerHtml
                             ElseIf Session("CheckOutUserID") = "" Then
                                 Password1.InnerHtml = "Checkout Option Prevents Viewing Password Values"
+                                Password1HID.InnerHtml = Password1.InnerHtml
                             End If
                         End If
 
@@ -779,7 +785,7 @@ Partial Class passwords_Shared_viewhistory
                         End If
 
                         If row("Password").ToString <> "" Then
-                            If Session("CompareScreenPasswordVisibility") = "2" Then ' Masked, but if user clicks, it shows
+                            If Session("CompareScreenPasswordVisibility") = "2" And Session("HidePasswords") <> True Then ' Masked, but if user clicks, it shows
                                 Password2HID.InnerHtml = HttpUtility.HtmlEncode(row("Password").ToString) ' This is a hidden variable storing the Password value
                                 Password2.InnerHtml = HttpUtility.HtmlEncode(MaskPassword(row("Password").ToString))
                             ElseIf Session("HidePasswords") = True Then
@@ -789,12 +795,15 @@ Partial Class passwords_Shared_viewhistory
                             End If
                         Else
                             Password2.InnerHtml = "&nbsp;"
+                            Password2HID.InnerHtml = Password2.InnerHtml
                         End If
                         If Session("RequiresCheckout") = True Then
                             If Session("CheckOutUserID") <> "" And Session("CheckOutUserID") <> Session("UserID") Then
                                 Password2.InnerHtml = "Checkout Option Prevents Viewing Password Values"
+                                Password2HID.InnerHtml = Password2.InnerHtml
                             ElseIf Session("CheckOutUserID") = "" Then
                                 Password2.InnerHtml = "Checkout Option Prevents Viewing Password Values"
+                                Password2HID.InnerHtml = Password2.InnerHtml
                             End If
                         End If
 

@@ -61,6 +61,7 @@ Public Class RulesTests
     <Fact>
     Public Sub MaskedPasswordsAreShownByUnmask()
         site.AddPassword(301, "M")
+        site.AddHistory(301, New DateTime(2026, 4, 1, 8, 0, 0), "jsmith", "Oldest", "Password=")
         TwoVersions(301)
         browser.SignIn(301, "CompareScreenPasswordVisibility=2")
         browser.Open()
@@ -71,6 +72,11 @@ Public Class RulesTests
         browser.PostBack("UnmaskButton")
         Assert.Equal("new-secret", browser.Inner("Password1"))
         Assert.Equal("old-secret", browser.Inner("Password2"))
+
+        browser.PostBack("NextButton")
+        browser.PostBack("UnmaskButton")
+        Assert.Equal("old-secret", browser.Inner("Password1"))
+        Assert.Equal("&nbsp;", browser.Inner("Password2"))
     End Sub
 
     <Fact>
@@ -86,6 +92,12 @@ Public Class RulesTests
         browser.Open()
         Assert.Equal("****", browser.Inner("Password1"))
         Assert.DoesNotContain("<a id=""UnmaskButton""", browser.Html)
+
+        browser.SignIn(302, "CompareScreenPasswordVisibility=2")
+        browser.Open()
+        Assert.Equal("**********", browser.Inner("Password1"))
+        Assert.DoesNotContain("new-secret", browser.Html)
+        Assert.DoesNotContain("<a id=""UnmaskButton""", browser.Html)
     End Sub
 
     <Fact>
@@ -98,6 +110,13 @@ Public Class RulesTests
         browser.Open()
         Assert.Equal("Checkout Option Prevents Viewing Password Values", browser.Inner("Password1"))
         Assert.Equal("Checkout Option Prevents Viewing Password Values", browser.Inner("Password2"))
+
+        browser.SignIn(303, "CompareScreenPasswordVisibility=2")
+        browser.Open()
+        Assert.DoesNotContain("new-secret", browser.Html)
+        browser.PostBack("UnmaskButton")
+        Assert.Equal("Checkout Option Prevents Viewing Password Values", browser.Inner("Password1"))
+        browser.SignIn(303)
 
         Execute(site.Database, "UPDATE Passwords SET CheckOutUserID = 'jsmith' WHERE PasswordID = 303")
         browser.Open()
