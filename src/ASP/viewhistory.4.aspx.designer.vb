@@ -11,202 +11,102 @@ Partial Public Class passwords_shared_viewhistory_aspx
 
     <DebuggerNonUserCode>
     Private Function __BuildControl__control107() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("</td>" & vbCrLf & "                        <td style=""vertical-align: top;"" class=""recordColumn"">" & vbCrLf & "                            <table cellpadding=""0"" cellspacing =""0"" style=""border: 0px;"">" & vbCrLf & "                            <tr>" & vbCrLf & vbTab & "                            <td style=""vertical-align: top;"">")
-        Dim owner As passwords_shared_viewhistory_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 23129
-        traceData(3) = 274
-        traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 23129, 274, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode>
     Private Function __BuildControlAccountType1Image() As WebControls.Image
-        Dim result As WebControls.Image
         Dim image As WebControls.Image = New WebControls.Image()
         AccountType1Image = image
         image.ApplyStyleSheetSkin(Me)
         image.ID = "AccountType1Image"
         image.ImageAlign = ImageAlign.AbsMiddle
         image.ImageUrl = "~/images/spacer.gif"
-        Dim owner As passwords_shared_viewhistory_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = image
-        traceData(1) = Nothing
-        traceData(2) = 23403
-        traceData(3) = 105
-        traceData(4) = False
-        owner.__PageInspector_SetTraceData(traceData)
-        result = image
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {image, Nothing, 23403, 105, False})
+        Return image
     End Function
 
     <DebuggerNonUserCode>
     Private Function __BuildControl__control108() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("&nbsp;</td>" & vbCrLf & vbTab & "                            <td style=""vertical-align: top;"">")
-        Dim owner As passwords_shared_viewhistory_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 23508
-        traceData(3) = 75
-        traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 23508, 75, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode>
     Private Function __BuildControlAccountType1() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim div As HtmlGenericControl = New HtmlGenericControl("div")
         AccountType1 = div
         div.ID = "AccountType1"
-        Dim owner As passwords_shared_viewhistory_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = div
-        traceData(1) = Nothing
-        traceData(2) = 23583
-        traceData(3) = 44
-        traceData(4) = False
-        owner.__PageInspector_SetTraceData(traceData)
-        result = div
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {div, Nothing, 23583, 44, False})
+        Return div
     End Function
 
     <DebuggerNonUserCode>
     Private Function __BuildControl__control109() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("</td>" & vbCrLf & "                            </tr>" & vbCrLf & "                            </table>" & vbCrLf & "                        </td>" & vbCrLf & "                        <td style=""vertical-align: top;"" class=""spacerColumn"">")
-        Dim owner As passwords_shared_viewhistory_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 23627
-        traceData(3) = 189
-        traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 23627, 189, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode>
     Private Function __BuildControlAccountTypeImage() As WebControls.Image
-        Dim result As WebControls.Image
         Dim image As WebControls.Image = New WebControls.Image()
         AccountTypeImage = image
         image.ApplyStyleSheetSkin(Me)
         image.ID = "AccountTypeImage"
         image.ImageUrl = "~/images/compare_same.png"
         image.ImageAlign = ImageAlign.TextTop
-        Dim owner As passwords_shared_viewhistory_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = image
-        traceData(1) = Nothing
-        traceData(2) = 23816
-        traceData(3) = 108
-        traceData(4) = False
-        owner.__PageInspector_SetTraceData(traceData)
-        result = image
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {image, Nothing, 23816, 108, False})
+        Return image
     End Function
 
     <DebuggerNonUserCode>
     Private Function __BuildControl__control110() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("</td>" & vbCrLf & "                        <td style=""vertical-align: top;"" class=""recordColumn"">" & vbCrLf & "                            <table cellpadding=""0"" cellspacing =""0"" style=""border: 0px;"">" & vbCrLf & "                            <tr>" & vbCrLf & vbTab & "                            <td style=""vertical-align: top;"">")
-        Dim owner As passwords_shared_viewhistory_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 23924
-        traceData(3) = 274
-        traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 23924, 274, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode>
     Private Function __BuildControlAccountType2Image() As WebControls.Image
-        Dim result As WebControls.Image
         Dim image As WebControls.Image = New WebControls.Image()
         AccountType2Image = image
         image.ApplyStyleSheetSkin(Me)
         image.ID = "AccountType2Image"
         image.ImageAlign = ImageAlign.AbsMiddle
         image.ImageUrl = "~/images/spacer.gif"
-        Dim owner As passwords_shared_viewhistory_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = image
-        traceData(1) = Nothing
-        traceData(2) = 24198
-        traceData(3) = 105
-        traceData(4) = False
-        owner.__PageInspector_SetTraceData(traceData)
-        result = image
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {image, Nothing, 24198, 105, False})
+        Return image
     End Function
 
     <DebuggerNonUserCode>
     Private Function __BuildControl__control111() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("&nbsp;</td>" & vbCrLf & vbTab & "                            <td style=""vertical-align: top;"">")
-        Dim owner As passwords_shared_viewhistory_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 24303
-        traceData(3) = 75
-        traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 24303, 75, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode>
     Private Function __BuildControlAccountType2() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim div As HtmlGenericControl = New HtmlGenericControl("div")
         AccountType2 = div
         div.ID = "AccountType2"
-        Dim owner As passwords_shared_viewhistory_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = div
-        traceData(1) = Nothing
-        traceData(2) = 24378
-        traceData(3) = 44
-        traceData(4) = False
-        owner.__PageInspector_SetTraceData(traceData)
-        result = div
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {div, Nothing, 24378, 44, False})
+        Return div
     End Function
 
     <DebuggerNonUserCode>
     Private Function __BuildControl__control112() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("</td>" & vbCrLf & "                            </tr>" & vbCrLf & "                            </table>" & vbCrLf & "                        </td>" & vbCrLf & "                    </tr>" & vbCrLf & "                </table>" & vbCrLf & "            ")
-        Dim owner As passwords_shared_viewhistory_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 24422
-        traceData(3) = 176
-        traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 24422, 176, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode>
     Private Function __BuildControlAccountTypeDiv() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim div As HtmlGenericControl = New HtmlGenericControl("div")
         AccountTypeDiv = div
         div.ID = "AccountTypeDiv"
@@ -249,195 +149,96 @@ Partial Public Class passwords_shared_viewhistory_aspx
         parser.AddParsedSubObject(type2Div)
         closingLiteral = __BuildControl__control112()
         parser.AddParsedSubObject(closingLiteral)
-        Dim owner As passwords_shared_viewhistory_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = div
-        traceData(1) = Nothing
-        traceData(2) = 22799
-        traceData(3) = 1805
-        traceData(4) = False
-        owner.__PageInspector_SetTraceData(traceData)
-        result = div
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {div, Nothing, 22799, 1805, False})
+        Return div
     End Function
 
     <DebuggerNonUserCode>
     Private Function __BuildControl__control113() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & vbCrLf & "            ")
-        Dim owner As passwords_shared_viewhistory_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 24604
-        traceData(3) = 16
-        traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 24604, 16, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode>
     Private Function __BuildControl__control114() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "                <table cellpadding=""0"" cellspacing =""0"" style=""border: 0px;"">" & vbCrLf & "                    <tr>" & vbCrLf & "                        <td style=""vertical-align: top;"" class=""fieldColumn"">")
-        Dim owner As passwords_shared_viewhistory_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 24652
-        traceData(3) = 184
-        traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 24652, 184, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode>
     Private Function __BuildControlURLLabel() As Label
-        Dim result As Label
         Dim fieldLabel As Label = New Label()
         URLLabel = fieldLabel
         fieldLabel.ApplyStyleSheetSkin(Me)
         fieldLabel.ID = "URLLabel"
         fieldLabel.Text = "URL"
         DirectCast(fieldLabel, IAttributeAccessor).SetAttribute("style", "font-weight: 700;")
-        Dim owner As passwords_shared_viewhistory_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = fieldLabel
-        traceData(1) = Nothing
-        traceData(2) = 24836
-        traceData(3) = 89
-        traceData(4) = False
-        owner.__PageInspector_SetTraceData(traceData)
-        result = fieldLabel
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {fieldLabel, Nothing, 24836, 89, False})
+        Return fieldLabel
     End Function
 
     <DebuggerNonUserCode>
     Private Function __BuildControl__control115() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("</td>" & vbCrLf & "                        <td style=""vertical-align: top;"" class=""recordColumn"">")
-        Dim owner As passwords_shared_viewhistory_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 24925
-        traceData(3) = 85
-        traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 24925, 85, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode>
     Private Function __BuildControlURL1() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim div As HtmlGenericControl = New HtmlGenericControl("div")
         URL1 = div
         div.ID = "URL1"
-        Dim owner As passwords_shared_viewhistory_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = div
-        traceData(1) = Nothing
-        traceData(2) = 25010
-        traceData(3) = 36
-        traceData(4) = False
-        owner.__PageInspector_SetTraceData(traceData)
-        result = div
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {div, Nothing, 25010, 36, False})
+        Return div
     End Function
 
     <DebuggerNonUserCode>
     Private Function __BuildControl__control116() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("</td>" & vbCrLf & "                        <td style=""vertical-align: top;"" class=""spacerColumn"">")
-        Dim owner As passwords_shared_viewhistory_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 25046
-        traceData(3) = 85
-        traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 25046, 85, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode>
     Private Function __BuildControlURLImage() As WebControls.Image
-        Dim result As WebControls.Image
         Dim image As WebControls.Image = New WebControls.Image()
         URLImage = image
         image.ApplyStyleSheetSkin(Me)
         image.ID = "URLImage"
         image.ImageUrl = "~/images/compare_same.png"
         image.ImageAlign = ImageAlign.TextTop
-        Dim owner As passwords_shared_viewhistory_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = image
-        traceData(1) = Nothing
-        traceData(2) = 25131
-        traceData(3) = 100
-        traceData(4) = False
-        owner.__PageInspector_SetTraceData(traceData)
-        result = image
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {image, Nothing, 25131, 100, False})
+        Return image
     End Function
 
     <DebuggerNonUserCode>
     Private Function __BuildControl__control117() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("</td>" & vbCrLf & "                        <td style=""vertical-align: top;"" class=""recordColumn"">")
-        Dim owner As passwords_shared_viewhistory_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 25231
-        traceData(3) = 85
-        traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 25231, 85, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode>
     Private Function __BuildControlURL2() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim div As HtmlGenericControl = New HtmlGenericControl("div")
         URL2 = div
         div.ID = "URL2"
-        Dim owner As passwords_shared_viewhistory_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = div
-        traceData(1) = Nothing
-        traceData(2) = 25316
-        traceData(3) = 36
-        traceData(4) = False
-        owner.__PageInspector_SetTraceData(traceData)
-        result = div
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {div, Nothing, 25316, 36, False})
+        Return div
     End Function
 
     <DebuggerNonUserCode>
     Private Function __BuildControl__control118() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("</td>" & vbCrLf & "                    </tr>" & vbCrLf & "                </table>" & vbCrLf & "            ")
-        Dim owner As passwords_shared_viewhistory_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 25352
-        traceData(3) = 72
-        traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 25352, 72, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode>
     Private Function __BuildControlURLDiv() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim div As HtmlGenericControl = New HtmlGenericControl("div")
         URLDiv = div
         div.ID = "URLDiv"
@@ -468,195 +269,96 @@ Partial Public Class passwords_shared_viewhistory_aspx
         parser.AddParsedSubObject(newValueDiv)
         closingLiteral = __BuildControl__control118()
         parser.AddParsedSubObject(closingLiteral)
-        Dim owner As passwords_shared_viewhistory_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = div
-        traceData(1) = Nothing
-        traceData(2) = 24620
-        traceData(3) = 810
-        traceData(4) = False
-        owner.__PageInspector_SetTraceData(traceData)
-        result = div
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {div, Nothing, 24620, 810, False})
+        Return div
     End Function
 
     <DebuggerNonUserCode>
     Private Function __BuildControl__control119() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & vbCrLf & "            ")
-        Dim owner As passwords_shared_viewhistory_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 25430
-        traceData(3) = 16
-        traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 25430, 16, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode>
     Private Function __BuildControl__control120() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "                <table cellpadding=""0"" cellspacing =""0"" style=""border: 0px;"">" & vbCrLf & "                    <tr>" & vbCrLf & "                        <td style=""vertical-align: top;"" class=""fieldColumn"">")
-        Dim owner As passwords_shared_viewhistory_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 25483
-        traceData(3) = 184
-        traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 25483, 184, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode>
     Private Function __BuildControlPasswordLabel() As Label
-        Dim result As Label
         Dim fieldLabel As Label = New Label()
         PasswordLabel = fieldLabel
         fieldLabel.ApplyStyleSheetSkin(Me)
         fieldLabel.ID = "PasswordLabel"
         fieldLabel.Text = "Password"
         DirectCast(fieldLabel, IAttributeAccessor).SetAttribute("style", "font-weight: 700;")
-        Dim owner As passwords_shared_viewhistory_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = fieldLabel
-        traceData(1) = Nothing
-        traceData(2) = 25667
-        traceData(3) = 99
-        traceData(4) = False
-        owner.__PageInspector_SetTraceData(traceData)
-        result = fieldLabel
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {fieldLabel, Nothing, 25667, 99, False})
+        Return fieldLabel
     End Function
 
     <DebuggerNonUserCode>
     Private Function __BuildControl__control121() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("</td>" & vbCrLf & "                        <td style=""vertical-align: top;"" class=""recordColumn"">")
-        Dim owner As passwords_shared_viewhistory_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 25766
-        traceData(3) = 85
-        traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 25766, 85, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode>
     Private Function __BuildControlPassword1() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim div As HtmlGenericControl = New HtmlGenericControl("div")
         Password1 = div
         div.ID = "Password1"
-        Dim owner As passwords_shared_viewhistory_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = div
-        traceData(1) = Nothing
-        traceData(2) = 25851
-        traceData(3) = 41
-        traceData(4) = False
-        owner.__PageInspector_SetTraceData(traceData)
-        result = div
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {div, Nothing, 25851, 41, False})
+        Return div
     End Function
 
     <DebuggerNonUserCode>
     Private Function __BuildControl__control122() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("</td>" & vbCrLf & "                        <td style=""vertical-align: top;"" class=""spacerColumn"">")
-        Dim owner As passwords_shared_viewhistory_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 25892
-        traceData(3) = 85
-        traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 25892, 85, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode>
     Private Function __BuildControlPasswordImage() As WebControls.Image
-        Dim result As WebControls.Image
         Dim image As WebControls.Image = New WebControls.Image()
         PasswordImage = image
         image.ApplyStyleSheetSkin(Me)
         image.ID = "PasswordImage"
         image.ImageUrl = "~/images/compare_same.png"
         image.ImageAlign = ImageAlign.TextTop
-        Dim owner As passwords_shared_viewhistory_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = image
-        traceData(1) = Nothing
-        traceData(2) = 25977
-        traceData(3) = 105
-        traceData(4) = False
-        owner.__PageInspector_SetTraceData(traceData)
-        result = image
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {image, Nothing, 25977, 105, False})
+        Return image
     End Function
 
     <DebuggerNonUserCode>
     Private Function __BuildControl__control123() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("</td>" & vbCrLf & "                        <td style=""vertical-align: top;"" class=""recordColumn"">")
-        Dim owner As passwords_shared_viewhistory_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 26082
-        traceData(3) = 85
-        traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 26082, 85, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode>
     Private Function __BuildControlPassword2() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim div As HtmlGenericControl = New HtmlGenericControl("div")
         Password2 = div
         div.ID = "Password2"
-        Dim owner As passwords_shared_viewhistory_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = div
-        traceData(1) = Nothing
-        traceData(2) = 26167
-        traceData(3) = 41
-        traceData(4) = False
-        owner.__PageInspector_SetTraceData(traceData)
-        result = div
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {div, Nothing, 26167, 41, False})
+        Return div
     End Function
 
     <DebuggerNonUserCode>
     Private Function __BuildControl__control124() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("</td>" & vbCrLf & "                    </tr>" & vbCrLf & "                </table>" & vbCrLf & "            ")
-        Dim owner As passwords_shared_viewhistory_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 26208
-        traceData(3) = 72
-        traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 26208, 72, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode>
     Private Function __BuildControlPasswordDiv() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim div As HtmlGenericControl = New HtmlGenericControl("div")
         PasswordDiv = div
         div.ID = "PasswordDiv"
@@ -687,103 +389,50 @@ Partial Public Class passwords_shared_viewhistory_aspx
         parser.AddParsedSubObject(newValueDiv)
         closingLiteral = __BuildControl__control124()
         parser.AddParsedSubObject(closingLiteral)
-        Dim owner As passwords_shared_viewhistory_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = div
-        traceData(1) = Nothing
-        traceData(2) = 25446
-        traceData(3) = 840
-        traceData(4) = False
-        owner.__PageInspector_SetTraceData(traceData)
-        result = div
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {div, Nothing, 25446, 840, False})
+        Return div
     End Function
 
     <DebuggerNonUserCode>
     Private Function __BuildControl__control125() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "            " & vbCrLf & "            ")
-        Dim owner As passwords_shared_viewhistory_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 26286
-        traceData(3) = 28
-        traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 26286, 28, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode>
     Private Function __BuildControl__control126() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "                <table cellpadding=""0"" cellspacing =""0"" style=""border: 0px;"">" & vbCrLf & "                    <tr>" & vbCrLf & "                        <td style=""vertical-align: top;"" class=""fieldColumn"">")
-        Dim owner As passwords_shared_viewhistory_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 26353
-        traceData(3) = 184
-        traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 26353, 184, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode>
     Private Function __BuildControlExpiryDateLabel() As Label
-        Dim result As Label
         Dim fieldLabel As Label = New Label()
         ExpiryDateLabel = fieldLabel
         fieldLabel.ApplyStyleSheetSkin(Me)
         fieldLabel.ID = "ExpiryDateLabel"
         fieldLabel.Text = "Expiry Date"
         DirectCast(fieldLabel, IAttributeAccessor).SetAttribute("style", "font-weight: 700;")
-        Dim owner As passwords_shared_viewhistory_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = fieldLabel
-        traceData(1) = Nothing
-        traceData(2) = 26537
-        traceData(3) = 104
-        traceData(4) = False
-        owner.__PageInspector_SetTraceData(traceData)
-        result = fieldLabel
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {fieldLabel, Nothing, 26537, 104, False})
+        Return fieldLabel
     End Function
 
     <DebuggerNonUserCode>
     Private Function __BuildControl__control127() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("</td>" & vbCrLf & "                        <td style=""vertical-align: top;"" class=""recordColumn"">")
-        Dim owner As passwords_shared_viewhistory_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 26641
-        traceData(3) = 85
-        traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 26641, 85, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode>
     Private Function __BuildControlExpiryDate1() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim div As HtmlGenericControl = New HtmlGenericControl("div")
         ExpiryDate1 = div
         div.ID = "ExpiryDate1"
-        Dim owner As passwords_shared_viewhistory_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = div
-        traceData(1) = Nothing
-        traceData(2) = 26726
-        traceData(3) = 43
-        traceData(4) = False
-        owner.__PageInspector_SetTraceData(traceData)
-        result = div
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {div, Nothing, 26726, 43, False})
+        Return div
     End Function
 
 End Class
